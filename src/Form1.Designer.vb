@@ -27,6 +27,7 @@ Partial Class Form1
         Me.btnManaRegen = New System.Windows.Forms.Button()
         Me.btnBlock = New System.Windows.Forms.Button()
         Me.btnMaxMana = New System.Windows.Forms.Button()
+        Me.btnSyn = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.btnCast = New System.Windows.Forms.Button()
@@ -93,6 +94,14 @@ Partial Class Form1
         Me.btnMaxMana.TabIndex = 3
         Me.btnMaxMana.Text = "Max Mana"
         '
+        'btnSyn
+        '
+        Me.btnSyn.Location = New System.Drawing.Point(80, 360)
+        Me.btnSyn.Name = "btnSyn"
+        Me.btnSyn.Size = New System.Drawing.Size(104, 23)
+        Me.btnSyn.TabIndex = 4
+        Me.btnSyn.Text = "Synergy"
+        '
         'Label1
         '
         Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
@@ -148,6 +157,7 @@ Partial Class Form1
         Me.Controls.Add(Me.btnCast)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.btnSyn)
         Me.Controls.Add(Me.btnMaxMana)
         Me.Controls.Add(Me.btnBlock)
         Me.Controls.Add(Me.btnManaRegen)
@@ -167,6 +177,7 @@ Partial Class Form1
     Friend WithEvents btnManaRegen As System.Windows.Forms.Button
     Friend WithEvents btnBlock As System.Windows.Forms.Button
     Friend WithEvents btnMaxMana As System.Windows.Forms.Button
+    Friend WithEvents btnSyn As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents btnCast As System.Windows.Forms.Button

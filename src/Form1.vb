@@ -51,7 +51,7 @@ Public Class Form1
         f6.Show()
     End Sub
 
-    Private Sub btnSyn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSyn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSyn.Click
         'Call Form7 - SynFill when clicked
         Dim f7 As Form7 = New Form7
         f7.Show()
