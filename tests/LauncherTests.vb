@@ -16,11 +16,27 @@ Module LauncherTests
         Next
     End Sub
 
-    Public Sub FileExitClosesTheLauncher()
-        Dim launcher = Launch()
-        MenuItem(launcher, "File", "Exit").PerformClick()
-        Application.DoEvents()
-        Equal(True, launcher.IsDisposed, "launcher closed")
+    ''' <summary>
+    ''' Starts the program as its own start does and presses File > Exit once the launcher is up;
+    ''' the start returning is the program ending. A program still running half a second later is
+    ''' stopped, and the test fails.
+    ''' </summary>
+    Public Sub FileExitEndsTheProgram()
+        Dim ticks = 0
+        Dim timer As New Timer With {.Interval = 500}
+        AddHandler timer.Tick, Sub()
+                                   ticks += 1
+                                   Dim launcher = Application.OpenForms.OfType(Of D2Utility.Form1)().FirstOrDefault()
+                                   If ticks > 1 Then
+                                       Application.ExitThread()
+                                   ElseIf launcher IsNot Nothing Then
+                                       MenuItem(launcher, "File", "Exit").PerformClick()
+                                   End If
+                               End Sub
+        timer.Start()
+        GetType(D2Utility.Form1).GetMethod("Main").Invoke(Nothing, Nothing)
+        timer.Dispose()
+        Equal(1, ticks, "ticks until the program ended")
     End Sub
 
     Public Sub CtrlXClosesTheLauncher()
