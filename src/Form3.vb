@@ -10,6 +10,10 @@ Public Class Form3
         Dim lifeRegen As Integer
         Dim perSecond As Single
 
+        If Not IsNumeric(txtLifeRegen.Text) Then
+            lblLifeRegenAns.Text = "Please enter a number"
+            Exit Sub
+        End If
         lifeRegen = txtLifeRegen.Text
 
         ' For example, an input of 512 gives 512 * 25 / 256 = 50.

@@ -25,8 +25,11 @@ Public Class Form4
         Dim manaRegen As Integer
         Dim ansMana As Single
 
-        ' Both texts convert implicitly to Integer, so non-numeric text raises an
-        ' InvalidCastException.
+        ' Both texts convert implicitly to Integer, so they are first checked to be numbers.
+        If Not IsNumeric(txtMaxMana.Text) Or Not IsNumeric(txtManaRegen.Text) Then
+            lblManaRegen.Text = "Please enter a number in each box"
+            Exit Sub
+        End If
         maxMana = txtMaxMana.Text
         manaRegen = txtManaRegen.Text
 

@@ -20,11 +20,15 @@ Public Class Form5
 	Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
 		Dim intLvl As Integer
 		Dim intBlock As Integer
+		If Not IsNumeric(txtLvl.Text) OrElse Not IsNumeric(txtBlock.Text) OrElse CInt(txtBlock.Text) = 0 Then
+			lblDex.Text = "Please enter a number in each box, and a block that is not zero"
+			Exit Sub
+		End If
 		intLvl = txtLvl.Text
 		intBlock = txtBlock.Text
 		' Example: level 80 and block 60 give 80 * 2 * 75 = 12000, divided by 60 is 200, and 215
-		' is shown.
-		Dim item As Integer = (intLvl * 2 * 75) / intBlock
+		' is shown. A fraction rounds up, so level 81 needs 202.5, that is 203, and 218 is shown.
+		Dim item As Integer = Math.Ceiling((intLvl * 2 * 75) / intBlock)
 		Dim rune As Integer = item + 15
 		lblDex.Text = rune & " dexterity required for maximum blocking"
 

@@ -4,6 +4,10 @@ Public Class Form6
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
         Dim ctm, lev, ta, mana As Integer
         Dim ed As Double
+        If Not (IsNumeric(txtX1.Text) And IsNumeric(txtX2.Text) And IsNumeric(txtY.Text) And IsNumeric(txtE.Text) And IsNumeric(txtC.Text)) Then
+            Me.lblMana.Text = "Please enter a number in each box"
+            Exit Sub
+        End If
         ta = CInt(txtX1.Text)
         lev = CInt(txtX2.Text)
         ' Only the flat sum of the first two boxes gets the percentage bonus below; lev is then

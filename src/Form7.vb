@@ -36,7 +36,9 @@ Public Class Form7
     End Sub
 
     Private Sub btnCont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCont.Click
-        ' Calculate appears as soon as Continue is pressed, whatever count was chosen.
+        ' Continue does nothing until a count is in the box; then Calculate appears, whatever count
+        ' was chosen.
+        If Not IsNumeric(cboAmount.Text) Then Exit Sub
         btnCalc.Visible = True
 
         ' The combo text is turned into a number for each comparison, so "2" and "2.0" both pick
@@ -91,14 +93,23 @@ Public Class Form7
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
 
         lblDamage.Visible = True
+        'The base and each bonus box that is shown and filled must hold a number
+        Dim allNumbers As Boolean = IsNumeric(txtBase.Text)
+        For Each box As System.Windows.Forms.TextBox In New System.Windows.Forms.TextBox() {txtSynOne, txtSynTwo, txtSynThree, txtSynFour}
+            If box.Visible And box.Text <> "" And Not IsNumeric(box.Text) Then allNumbers = False
+        Next
+        If Not allNumbers Then
+            lblDamage.Text = "Please enter a number in each box"
+            Exit Sub
+        End If
         'Get value of the txtBase textbox and convert it to an int
         Dim intBase As Integer = CInt(txtBase.Text)
 
-        'Create variables for the synergy boxes (an empty box counts as zero)
-        Dim intSynOne As Integer = CInt(If(txtSynOne.Text = "", "0", txtSynOne.Text))
-        Dim intSynTwo As Integer = CInt(If(txtSynTwo.Text = "", "0", txtSynTwo.Text))
-        Dim intSynThree As Integer = CInt(If(txtSynThree.Text = "", "0", txtSynThree.Text))
-        Dim intSynFour As Integer = CInt(If(txtSynFour.Text = "", "0", txtSynFour.Text))
+        'Create variables for the synergy boxes (an empty or hidden box counts as zero)
+        Dim intSynOne As Integer = CInt(If(txtSynOne.Visible And txtSynOne.Text <> "", txtSynOne.Text, "0"))
+        Dim intSynTwo As Integer = CInt(If(txtSynTwo.Visible And txtSynTwo.Text <> "", txtSynTwo.Text, "0"))
+        Dim intSynThree As Integer = CInt(If(txtSynThree.Visible And txtSynThree.Text <> "", txtSynThree.Text, "0"))
+        Dim intSynFour As Integer = CInt(If(txtSynFour.Visible And txtSynFour.Text <> "", txtSynFour.Text, "0"))
 
         'Declare the Needed Variables
         Dim intOne As Integer

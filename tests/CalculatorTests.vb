@@ -16,16 +16,18 @@ Module CalculatorTests
         Equal("6 mana point(s) regenerated per second", Shows(window, "lblManaRegen"), "answer")
     End Sub
 
-    Public Sub ManaRegenWithTextInsteadOfANumberShowsNoAnswer()
+    Public Sub LifeRegenWithAnEmptyBoxAsksForANumber()
+        Dim window = Open("btnLifeRegen")
+        Press(window, "btnLRCalc")
+        Equal("Please enter a number", Shows(window, "lblLifeRegenAns"), "answer")
+    End Sub
+
+    Public Sub ManaRegenWithTextInsteadOfANumberAsksForNumbers()
         Dim window = Open("btnManaRegen")
         Type(window, "txtMaxMana", "lots")
         Type(window, "txtManaRegen", "20")
-        Try
-            Press(window, "btnCalc")
-            Throw New Exception("no error for text")
-        Catch ex As InvalidCastException
-        End Try
-        Equal("", Shows(window, "lblManaRegen"), "answer")
+        Press(window, "btnCalc")
+        Equal("Please enter a number in each box", Shows(window, "lblManaRegen"), "answer")
     End Sub
 
     Public Sub MaxBlockingAtLevel80With60BlockNeeds215Dexterity()
@@ -38,6 +40,27 @@ Module CalculatorTests
         Equal(8, shields.Count(), "shields listed")
         Equal("Pally-84", MenuItem(window, "Blocking References", "Gerke's Sanctuary", "Pally-84").Text, "reference")
         Equal(True, shields.All(Function(s) s.MenuItems.Count > 0), "every shield has references")
+    End Sub
+
+    Public Sub MaxBlockingRoundsAFractionUpAndRefusesABlockOfZero()
+        Dim window = Open("btnBlock")
+        Type(window, "txtLvl", "81")
+        Type(window, "txtBlock", "60")
+        Press(window, "btnCalc")
+        Equal("218 dexterity required for maximum blocking", Shows(window, "lblDex"), "answer for 202.5")
+        Type(window, "txtBlock", "0")
+        Press(window, "btnCalc")
+        Equal("Please enter a number in each box, and a block that is not zero", Shows(window, "lblDex"), "answer for block 0")
+    End Sub
+
+    Public Sub MaxManaWithAnEmptyBoxAsksForNumbers()
+        Dim window = Open("btnMaxMana")
+        Type(window, "txtX1", "100")
+        Type(window, "txtX2", "50")
+        Type(window, "txtY", "20")
+        Type(window, "txtE", "10")
+        Press(window, "btnCalc")
+        Equal("Please enter a number in each box", Shows(window, "lblMana"), "answer")
     End Sub
 
     Public Sub MaxManaOfTheFiveBoxesTotals230()

@@ -31,15 +31,31 @@ Module SynergyTests
         Equal("250 total damage", Shows(window, "lblDamage"), "answer")
     End Sub
 
-    Public Sub ALowerCountHidesTheBoxesOpenedBefore()
+    Public Sub ALowerCountHidesTheBoxesOpenedBeforeAndLeavesThemOutOfTheTotal()
         Dim window = Continued("4")
         Equal("1111", BoxesShown(window), "four boxes")
+        For Each box In {"txtSynOne", "txtSynTwo", "txtSynThree", "txtSynFour"}
+            Type(window, box, "25")
+        Next
         Pick(window, "cboAmount", "1")
         Press(window, "btnCont")
         Equal("1000", BoxesShown(window), "one box")
+        Press(window, "btnCalc")
+        Equal("250 total damage", Shows(window, "lblDamage"), "answer")
     End Sub
 
-    Public Sub ClearPutsTheFormBackToItsOpeningState()
+    Public Sub CalculateWithoutANumberInAShownBoxAsksForNumbers()
+        Dim window = Continued("1")
+        Type(window, "txtBase", "")
+        Press(window, "btnCalc")
+        Equal("Please enter a number in each box", Shows(window, "lblDamage"), "answer with no base")
+        Type(window, "txtBase", "200")
+        Type(window, "txtSynOne", "ten")
+        Press(window, "btnCalc")
+        Equal("Please enter a number in each box", Shows(window, "lblDamage"), "answer with a word for a bonus")
+    End Sub
+
+    Public Sub ClearPutsTheFormBackToItsOpeningStateWhereContinueWaitsForACount()
         Dim window = Continued("3")
         Type(window, "txtSynOne", "25")
         Press(window, "btnCalc")
@@ -47,6 +63,9 @@ Module SynergyTests
         Equal("0000", BoxesShown(window), "bonus boxes shown")
         Equal("", Shows(window, "txtBase") & Shows(window, "cboAmount") & Shows(window, "txtSynOne"), "values left")
         Equal(False, Seen(window, "btnCalc") OrElse Seen(window, "lblDamage"), "Calculate or answer shown")
+        Press(window, "btnCont")
+        Equal("0000", BoxesShown(window), "bonus boxes shown with no count")
+        Equal(False, Seen(window, "btnCalc"), "Calculate shown with no count")
     End Sub
 
 End Module
