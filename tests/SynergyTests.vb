@@ -9,8 +9,10 @@ Module SynergyTests
         Return window
     End Function
 
+    Private ReadOnly BonusBoxes As String() = {"txtSynOne", "txtSynTwo", "txtSynThree", "txtSynFour"}
+
     Private Function BoxesShown(ByVal window As Form) As String
-        Return String.Concat(From box In {"txtSynOne", "txtSynTwo", "txtSynThree", "txtSynFour"}
+        Return String.Concat(From box In BonusBoxes
                              Select If(Seen(window, box), "1", "0"))
     End Function
 
@@ -34,7 +36,7 @@ Module SynergyTests
     Public Sub ALowerCountHidesTheBoxesOpenedBeforeAndLeavesThemOutOfTheTotal()
         Dim window = Continued("4")
         Equal("1111", BoxesShown(window), "four boxes")
-        For Each box In {"txtSynOne", "txtSynTwo", "txtSynThree", "txtSynFour"}
+        For Each box In BonusBoxes
             Type(window, box, "25")
         Next
         Pick(window, "cboAmount", "1")
