@@ -28,9 +28,9 @@ Public Class Form5
 		intBlock = txtBlock.Text
 		' Example: level 80 and block 60 give 80 * 2 * 75 = 12000, divided by 60 is 200, and 215
 		' is shown. A fraction rounds up, so level 81 needs 202.5, that is 203, and 218 is shown.
-		Dim item As Integer = Math.Ceiling((intLvl * 2 * 75) / intBlock)
-		Dim rune As Integer = item + 15
-		lblDex.Text = rune & " dexterity required for maximum blocking"
+		Dim intDexAboveBase As Integer = Math.Ceiling((intLvl * 2 * 75) / intBlock)
+		Dim intDexRequired As Integer = intDexAboveBase + 15
+		lblDex.Text = intDexRequired & " dexterity required for maximum blocking"
 
 	End Sub
 End Class
