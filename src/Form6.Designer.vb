@@ -14,11 +14,11 @@ Partial Class Form6
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents txtX1 As System.Windows.Forms.TextBox
-    Friend WithEvents txtX2 As System.Windows.Forms.TextBox
-    Friend WithEvents txtY As System.Windows.Forms.TextBox
-    Friend WithEvents txtE As System.Windows.Forms.TextBox
-    Friend WithEvents txtC As System.Windows.Forms.TextBox
+    Friend WithEvents txtItemMana As System.Windows.Forms.TextBox
+    Friend WithEvents txtLevelMana As System.Windows.Forms.TextBox
+    Friend WithEvents txtMaxManaPercent As System.Windows.Forms.TextBox
+    Friend WithEvents txtItemEnergy As System.Windows.Forms.TextBox
+    Friend WithEvents txtManaPerLevel As System.Windows.Forms.TextBox
     Friend WithEvents btnCalc As System.Windows.Forms.Button
     Friend WithEvents lblMana As System.Windows.Forms.Label
 
@@ -35,11 +35,11 @@ Partial Class Form6
         Me.Label3 = New System.Windows.Forms.Label
         Me.Label4 = New System.Windows.Forms.Label
         Me.Label5 = New System.Windows.Forms.Label
-        Me.txtX1 = New System.Windows.Forms.TextBox
-        Me.txtX2 = New System.Windows.Forms.TextBox
-        Me.txtY = New System.Windows.Forms.TextBox
-        Me.txtE = New System.Windows.Forms.TextBox
-        Me.txtC = New System.Windows.Forms.TextBox
+        Me.txtItemMana = New System.Windows.Forms.TextBox
+        Me.txtLevelMana = New System.Windows.Forms.TextBox
+        Me.txtMaxManaPercent = New System.Windows.Forms.TextBox
+        Me.txtItemEnergy = New System.Windows.Forms.TextBox
+        Me.txtManaPerLevel = New System.Windows.Forms.TextBox
         Me.btnCalc = New System.Windows.Forms.Button
         Me.lblMana = New System.Windows.Forms.Label
         Me.SuspendLayout()
@@ -84,40 +84,40 @@ Partial Class Form6
         Me.Label5.TabIndex = 10
         Me.Label5.Text = "mana from mana per character level items"
         '
-        'txtX1
+        'txtItemMana
         '
-        Me.txtX1.Location = New System.Drawing.Point(176, 30)
-        Me.txtX1.Name = "txtX1"
-        Me.txtX1.TabIndex = 0
-        Me.txtX1.Text = ""
+        Me.txtItemMana.Location = New System.Drawing.Point(176, 30)
+        Me.txtItemMana.Name = "txtItemMana"
+        Me.txtItemMana.TabIndex = 0
+        Me.txtItemMana.Text = ""
         '
-        'txtX2
+        'txtLevelMana
         '
-        Me.txtX2.Location = New System.Drawing.Point(176, 94)
-        Me.txtX2.Name = "txtX2"
-        Me.txtX2.TabIndex = 1
-        Me.txtX2.Text = ""
+        Me.txtLevelMana.Location = New System.Drawing.Point(176, 94)
+        Me.txtLevelMana.Name = "txtLevelMana"
+        Me.txtLevelMana.TabIndex = 1
+        Me.txtLevelMana.Text = ""
         '
-        'txtY
+        'txtMaxManaPercent
         '
-        Me.txtY.Location = New System.Drawing.Point(176, 154)
-        Me.txtY.Name = "txtY"
-        Me.txtY.TabIndex = 2
-        Me.txtY.Text = ""
+        Me.txtMaxManaPercent.Location = New System.Drawing.Point(176, 154)
+        Me.txtMaxManaPercent.Name = "txtMaxManaPercent"
+        Me.txtMaxManaPercent.TabIndex = 2
+        Me.txtMaxManaPercent.Text = ""
         '
-        'txtE
+        'txtItemEnergy
         '
-        Me.txtE.Location = New System.Drawing.Point(176, 209)
-        Me.txtE.Name = "txtE"
-        Me.txtE.TabIndex = 3
-        Me.txtE.Text = ""
+        Me.txtItemEnergy.Location = New System.Drawing.Point(176, 209)
+        Me.txtItemEnergy.Name = "txtItemEnergy"
+        Me.txtItemEnergy.TabIndex = 3
+        Me.txtItemEnergy.Text = ""
         '
-        'txtC
+        'txtManaPerLevel
         '
-        Me.txtC.Location = New System.Drawing.Point(176, 273)
-        Me.txtC.Name = "txtC"
-        Me.txtC.TabIndex = 4
-        Me.txtC.Text = ""
+        Me.txtManaPerLevel.Location = New System.Drawing.Point(176, 273)
+        Me.txtManaPerLevel.Name = "txtManaPerLevel"
+        Me.txtManaPerLevel.TabIndex = 4
+        Me.txtManaPerLevel.Text = ""
         '
         'btnCalc
         '
@@ -141,11 +141,11 @@ Partial Class Form6
         Me.ClientSize = New System.Drawing.Size(488, 366)
         Me.Controls.Add(Me.lblMana)
         Me.Controls.Add(Me.btnCalc)
-        Me.Controls.Add(Me.txtC)
-        Me.Controls.Add(Me.txtE)
-        Me.Controls.Add(Me.txtY)
-        Me.Controls.Add(Me.txtX2)
-        Me.Controls.Add(Me.txtX1)
+        Me.Controls.Add(Me.txtManaPerLevel)
+        Me.Controls.Add(Me.txtItemEnergy)
+        Me.Controls.Add(Me.txtMaxManaPercent)
+        Me.Controls.Add(Me.txtLevelMana)
+        Me.Controls.Add(Me.txtItemMana)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
