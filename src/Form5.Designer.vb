@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 Partial Class Form5
 #Region " Windows Form Designer generated code "
 

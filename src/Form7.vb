@@ -28,7 +28,7 @@ Public Class Form7
         txtSynThree.Visible = False
         txtSynThree.Text = ""
         lblSynFour.Visible = False
-        txtSynFour.visible = False
+        txtSynFour.Visible = False
         txtSynFour.Text = ""
         lblDamage.Text = ""
         btnCalc.Visible = False
